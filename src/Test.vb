@@ -85,10 +85,10 @@ Public Class Test
         Qp = 0
 
         ' Randomize seeds Rnd from the system timer. Rnd returns a value from 0 up to but not
-        ' including 1, so nahoda is a whole number from 0 to 49. For example, Rnd() = 0.999 gives
-        ' Int(49.95) = 49.
+        ' including 1, so nahoda is a whole number from 0 to 50. For example, Rnd() = 0.999 gives
+        ' Int(50.949) = 50.
         Randomize()
-        nahoda = Int((49 - 0 + 1) * Rnd())
+        nahoda = Int((50 - 0 + 1) * Rnd())
 
         ' Each draw is independent, so the same question can come up more than once in one test.
         ' In every branch, Qp must name the button whose text below is correct; reordering the
