@@ -77,6 +77,7 @@ Public Class Test
         If (limit > 15) Then
             Timer1.Enabled = False
             Me.Close()
+            Exit Sub
         End If
 
         ' Both are reset so that neither the previous right answer nor the previous click carries
