@@ -201,7 +201,7 @@ Public Class Priroda
         MsgBox("Kirkuk Field, zásoby 100 mld. m3")
     End Sub
 
-    Private Sub RadioButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_ropa_Majnoon.Click
+    Private Sub RB_ropa_Majnoon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_ropa_Majnoon.Click
         MsgBox("Majnoon Field, zásoby 100 mld. m3")
     End Sub
 
