@@ -1,9 +1,9 @@
 ''' <summary>
-''' Tom is the page index, kept within 0 to 5 by disabling the buttons at each end.
+''' strana is the page index, kept within 0 to 5 by disabling the buttons at each end.
 ''' </summary>
 Public Class Hospodarstvi
 
-    Dim Tom As Integer
+    Dim strana As Integer
 
     ''' <summary>
     ''' Runs on every close, whether by Button1 or the close box, so Base is shown either way.
@@ -17,7 +17,7 @@ Public Class Hospodarstvi
     ''' </summary>
     Private Sub Hospodarstvi_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Tom = 0
+        strana = 0
         RTB1.Rtf = My.Resources.Resource1.Hospodarstvi_00
         PB1.BackgroundImage = My.Resources.Resource1.drill_rig
 
@@ -38,12 +38,12 @@ Public Class Hospodarstvi
     Private Sub B_prev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_prev.Click
         RTB1.Focus()
 
-        If Tom > 0 Then
-            Tom = Tom - 1
+        If strana > 0 Then
+            strana = strana - 1
             B_next.Enabled = True
         End If
 
-        If Tom = 0 Then
+        If strana = 0 Then
             B_prev.Enabled = False
         End If
 
@@ -53,12 +53,12 @@ Public Class Hospodarstvi
     Private Sub B_next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_next.Click
         RTB1.Focus()
 
-        If Tom < 5 Then
-            Tom = Tom + 1
+        If strana < 5 Then
+            strana = strana + 1
             B_prev.Enabled = True
         End If
 
-        If Tom = 5 Then
+        If strana = 5 Then
             B_next.Enabled = False
         End If
 
@@ -72,37 +72,37 @@ Public Class Hospodarstvi
     ''' </summary>
     Public Sub klik()
 
-        If Tom = 0 Then
+        If strana = 0 Then
             RTB1.Rtf = My.Resources.Resource1.Hospodarstvi_00
             PB1.BackgroundImage = My.Resources.Resource1.drill_rig
         End If
 
-        If Tom = 1 Then
+        If strana = 1 Then
             RTB1.Rtf = My.Resources.Resource1.Hospodarstvi_01
             PB1.BackgroundImage = My.Resources.Resource1.OPEC
             RB_opium.Visible = False
         End If
 
-        If Tom = 2 Then
+        If strana = 2 Then
             RTB1.Rtf = My.Resources.Resource1.Hospodarstvi_02
             PB1.BackgroundImage = My.Resources.Resource1.opiumpoppy
             RB_opium.Visible = True
         End If
 
-        If Tom = 3 Then
+        If strana = 3 Then
             RTB1.Rtf = My.Resources.Resource1.Hospodarstvi_03
             PB1.BackgroundImage = My.Resources.Resource1.OPEC
             RB_opium.Visible = False
             RB_negev.Visible = False
         End If
 
-        If Tom = 4 Then
+        If strana = 4 Then
             RTB1.Rtf = My.Resources.Resource1.Hospodarstvi_04
             PB1.BackgroundImage = My.Resources.Resource1.Mrtve_more_01
             RB_negev.Visible = True
         End If
 
-        If Tom = 5 Then
+        If strana = 5 Then
             RTB1.Rtf = My.Resources.Resource1.Hospodarstvi_05
             PB1.BackgroundImage = My.Resources.Resource1.Egypt_sat
             RB_negev.Visible = False

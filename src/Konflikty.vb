@@ -1,9 +1,9 @@
 ''' <summary>
-''' Tom is the page index, kept within 0 to 2 by disabling the buttons at each end.
+''' strana is the page index, kept within 0 to 2 by disabling the buttons at each end.
 ''' </summary>
 Public Class Konflikty
 
-    Dim Tom As Integer
+    Dim strana As Integer
 
     ''' <summary>
     ''' Runs on every close, whether by Button1 or the close box, so Base is shown either way.
@@ -16,7 +16,7 @@ Public Class Konflikty
     ''' Matches page 0 of klik; change both together.
     ''' </summary>
     Private Sub Konflikty_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Tom = 0
+        strana = 0
         RTB1.Rtf = My.Resources.Resource1.Konflikty_00
         PB1.BackgroundImage = My.Resources.Resource1.Znicene_domy
 
@@ -32,12 +32,12 @@ Public Class Konflikty
     Private Sub B_prev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_prev.Click
         RTB1.Focus()
 
-        If Tom > 0 Then
-            Tom = Tom - 1
+        If strana > 0 Then
+            strana = strana - 1
             B_next.Enabled = True
         End If
 
-        If Tom = 0 Then
+        If strana = 0 Then
             B_prev.Enabled = False
         End If
 
@@ -47,12 +47,12 @@ Public Class Konflikty
     Private Sub B_next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_next.Click
         RTB1.Focus()
 
-        If Tom < 2 Then
-            Tom = Tom + 1
+        If strana < 2 Then
+            strana = strana + 1
             B_prev.Enabled = True
         End If
 
-        If Tom = 2 Then
+        If strana = 2 Then
             B_next.Enabled = False
         End If
 
@@ -60,21 +60,21 @@ Public Class Konflikty
     End Sub
 
     ''' <summary>
-    ''' Page 2 reuses the page 0 picture. Any Tom outside 0 to 2 changes nothing.
+    ''' Page 2 reuses the page 0 picture. Any strana outside 0 to 2 changes nothing.
     ''' </summary>
     Public Sub klik()
 
-        If Tom = 0 Then
+        If strana = 0 Then
             RTB1.Rtf = My.Resources.Resource1.Konflikty_00
             PB1.BackgroundImage = My.Resources.Resource1.Znicene_domy
         End If
 
-        If Tom = 1 Then
+        If strana = 1 Then
             RTB1.Rtf = My.Resources.Resource1.Konflikty_01
             PB1.BackgroundImage = My.Resources.Resource1.IzPa
         End If
 
-        If Tom = 2 Then
+        If strana = 2 Then
             RTB1.Rtf = My.Resources.Resource1.Konflikty_02
             PB1.BackgroundImage = My.Resources.Resource1.Znicene_domy
         End If

@@ -3,7 +3,7 @@ Public Class Priroda
     ''' Current page index, kept in 0..5 by the navigation buttons. Its value picks both the text
     ''' and the map in klik.
     ''' </summary>
-    Dim Tom As Integer
+    Dim strana As Integer
 
     ''' <summary>
     ''' Runs on every way of closing, whether Button1 or the title bar, so the main menu always
@@ -22,7 +22,7 @@ Public Class Priroda
     ''' starts disabled since there is no earlier page.
     ''' </summary>
     Private Sub Priroda_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Tom = 0
+        strana = 0
         RTB1.Rtf = My.Resources.Resource1.Priroda_00
         PB1.BackgroundImage = My.Resources.Resource1.Mrtve_more_01
         B_prev.Enabled = False
@@ -80,13 +80,13 @@ Public Class Priroda
         ' Focus moves to RTB1 before a button may be disabled, so disabling the focused button
         ' does not send focus to some other control.
         RTB1.Focus()
-        ' The guard keeps Tom from going below 0. For example, clicking from page 1 gives Tom = 0,
+        ' The guard keeps strana from going below 0. For example, clicking from page 1 gives strana = 0,
         ' which then disables B_prev.
-        If Tom > 0 Then
-            Tom = Tom - 1
+        If strana > 0 Then
+            strana = strana - 1
             B_next.Enabled = True
         End If
-        If Tom = 0 Then
+        If strana = 0 Then
             B_prev.Enabled = False
         End If
         klik()
@@ -98,11 +98,11 @@ Public Class Priroda
         RTB1.Focus()
         ' Upper bound of 5 matches the last branch in klik. Adding a page means raising both 5s
         ' here and adding a branch there.
-        If Tom < 5 Then
-            Tom = Tom + 1
+        If strana < 5 Then
+            strana = strana + 1
             B_prev.Enabled = True
         End If
-        If Tom = 5 Then
+        If strana = 5 Then
             B_next.Enabled = False
         End If
         klik()
@@ -110,13 +110,13 @@ Public Class Priroda
     End Sub
 
     ''' <summary>
-    ''' Shows the page for Tom. Each branch only toggles the markers that differ from the pages next
-    ''' to it, so this relies on Tom changing by exactly one between calls. Jumping from page 3
+    ''' Shows the page for strana. Each branch only toggles the markers that differ from the pages next
+    ''' to it, so this relies on strana changing by exactly one between calls. Jumping from page 3
     ''' straight to 0, for example, would leave RB_pamu visible.
     ''' </summary>
     Sub klik()
 
-        If Tom = 0 Then
+        If strana = 0 Then
             RTB1.Rtf = My.Resources.Resource1.Priroda_00
             PB1.BackgroundImage = My.Resources.Resource1.Mrtve_more_01
             RB_Akaba.Visible = False
@@ -125,7 +125,7 @@ Public Class Priroda
 
         End If
 
-        If Tom = 1 Then
+        If strana = 1 Then
             RTB1.Rtf = My.Resources.Resource1.Priroda_01
             PB1.BackgroundImage = My.Resources.Resource1.Priroda_01_obr
             RB_Akaba.Visible = True
@@ -138,7 +138,7 @@ Public Class Priroda
 
         End If
 
-        If Tom = 2 Then
+        If strana = 2 Then
             RTB1.Rtf = My.Resources.Resource1.Priroda_02
             PB1.BackgroundImage = My.Resources.Resource1.Priroda_02_vyskyt
             RB_Akaba.Visible = False
@@ -152,7 +152,7 @@ Public Class Priroda
 
         End If
 
-        If Tom = 3 Then
+        If strana = 3 Then
             RTB1.Rtf = My.Resources.Resource1.Priroda_03
             PB1.BackgroundImage = My.Resources.Resource1.pamukkale11
 
@@ -167,7 +167,7 @@ Public Class Priroda
 
         End If
 
-        If Tom = 4 Then
+        If strana = 4 Then
             RTB1.Rtf = My.Resources.Resource1.Priroda_04
             PB1.BackgroundImage = My.Resources.Resource1.Egypt_sat
             RB_pamu.Visible = False
@@ -178,7 +178,7 @@ Public Class Priroda
             RB_Rabigh.Visible = False
         End If
 
-        If Tom = 5 Then
+        If strana = 5 Then
             RTB1.Rtf = My.Resources.Resource1.Priroda_05
             PB1.BackgroundImage = My.Resources.Resource1.Saudi_Arabia_Topo
             RB_Katrina.Visible = False
