@@ -36,10 +36,10 @@ Public Class Base
     End Sub
 
     ''' <summary>
-    ''' sekunda counts Timer1 ticks, so one unit is 200 ms, not a second. delay holds the tick count
+    ''' tiky counts Timer1 ticks, one every 200 ms. delay holds the tick count
     ''' at the last hover over any of the five moving tiles, and all five share it.
     ''' </summary>
-    Dim sekunda, delay, delay2 As Integer
+    Dim tiky, delay, delay2 As Integer
 
     Private Sub PB_staty_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB_staty.Click
         'jde na formu Staty
@@ -56,7 +56,7 @@ Public Class Base
     Private Sub PB_staty_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PB_staty.MouseMove
         'pohnout button
         PB_staty.Top = 350
-        delay = sekunda
+        delay = tiky
         ' Stopping this tile's timer keeps it raised while the pointer is on it, and MouseLeave
         ' starts the timer again. All these timers start enabled, so a tile left at 350 is pulled
         ' back by its own timer.
@@ -67,7 +67,7 @@ Public Class Base
     Private Sub PB_priroda_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PB_priroda.MouseMove
         'pohnout button
         PB_priroda.Top = 350
-        delay = sekunda
+        delay = tiky
         Timer2.Enabled = False
 
     End Sub
@@ -81,7 +81,7 @@ Public Class Base
     Private Sub PB_konf_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PB_konf.MouseMove
         'pohnout button
         PB_konf.Top = 350
-        delay = sekunda
+        delay = tiky
         Timer5.Enabled = False
     End Sub
 
@@ -94,7 +94,7 @@ Public Class Base
     Private Sub PB_hosp_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PB_hosp.MouseMove
         'pohnout button
         PB_hosp.Top = 350
-        delay = sekunda
+        delay = tiky
         Timer4.Enabled = False
     End Sub
 
@@ -112,7 +112,7 @@ Public Class Base
     Private Sub PB_obyv_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PB_obyv.MouseMove
         'pohnout button
         PB_obyv.Top = 350
-        delay = sekunda
+        delay = tiky
         Timer3.Enabled = False
     End Sub
 
@@ -162,7 +162,7 @@ Public Class Base
     'timers
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Timer1 runs for the form's whole life, and every drop timer compares against this count.
-        sekunda = sekunda + 1
+        tiky = tiky + 1
     End Sub
 
     'priroda
@@ -171,31 +171,31 @@ Public Class Base
         ' example, a hover at tick 10 lowers it from tick 12 on, about 400 ms later. Hovering
         ' another tile moves delay forward and postpones this drop as well. Timer2 serves priroda,
         ' Timer3 obyv, Timer4 hosp, Timer5 konf and Timer6 staty.
-        If delay + 1 < sekunda Then
+        If delay + 1 < tiky Then
             PB_priroda.Top = 374
         End If
     End Sub
 
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
-        If delay + 1 < sekunda Then
+        If delay + 1 < tiky Then
             PB_obyv.Top = 374
         End If
     End Sub
 
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
-        If delay + 1 < sekunda Then
+        If delay + 1 < tiky Then
             PB_hosp.Top = 374
         End If
     End Sub
 
     Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
-        If delay + 1 < sekunda Then
+        If delay + 1 < tiky Then
             PB_konf.Top = 374
         End If
     End Sub
 
     Private Sub Timer6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer6.Tick
-        If delay + 1 < sekunda Then
+        If delay + 1 < tiky Then
             PB_staty.Top = 374
         End If
     End Sub
