@@ -17,7 +17,7 @@ Public Class TestStatistika
             ' Both counters are Single, so this divides in floating point and rounds when assigned
             ' to Integer: 2 of 3 gives 67, and 1 of 8 gives 12.5, rounded to even as 12.
             uspesnost = (spravne / (spravne + spatne)) * 100
-            L_uspech.Text = CStr(uspesnost) & " %"
+            L_uspech.Text = uspesnost & " %"
 
         Else
             L_uspech.Text = "0 %"
